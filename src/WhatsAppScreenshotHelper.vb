@@ -13,7 +13,7 @@ Public Class WhatsAppScreenshotHelper
             End If
 
             ' Capture grid to image and save in temp folder
-            Dim tempFolder As String = Path.Combine(Path.GetTempPath(), "GridScreenshot_{Now.Ticks}.png")
+            Dim tempFolder As String = Path.Combine(Path.GetTempPath(), $"GridScreenshot_{Now.Ticks}.png")
             ' A zero width or height makes the Bitmap constructor throw; the Catch below reports
             ' it as a send error.
             Using bmp As New Bitmap(grid.Width, grid.Height)
