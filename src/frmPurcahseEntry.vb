@@ -60,6 +60,7 @@ Public Class frmPurcahseEntry
 
             ' Clearing the source first makes the lookup rebind when the same table is assigned
             ' again.
+            getPayeeInfo()
             txtpayee.Properties.DataSource = Nothing
             txtpayee.Properties.DataSource = ChqJson.PayeeTable
         Catch ex As Exception
