@@ -142,7 +142,9 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Friend Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
-            GetRow(rowHandle)(fieldName) = value
+            Dim row = GetRow(rowHandle)
+            If row Is Nothing Then Return
+            row(fieldName) = value
             If rowHandle < _grid.Rows.Count Then _grid.InvalidateRow(rowHandle)
         End Sub
 
