@@ -144,7 +144,7 @@ Partial Public Class frmClientData
     Private Sub btnCreateFolder_Click(sender As Object, e As EventArgs) Handles btnCreateFolder.Click
         Try
 
-            If txtclientid.Text = "" OrElse String.IsNullOrEmpty(txtclientid.Text) Then
+            If txtclientid.Text = "0" OrElse String.IsNullOrEmpty(txtclientid.Text) Then
                 MessageBox.Show("Select Client ID", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If
