@@ -55,7 +55,6 @@ Namespace DevExpress.Utils
         Public Property BackColor As Color
         Public Property BackColor2 As Color
         Public Property ForeColor As Color
-        Public Property BorderColor As Color
         Public Property Font As Font
         Public Property Image As Image
         Public Property GradientMode As System.Drawing.Drawing2D.LinearGradientMode
