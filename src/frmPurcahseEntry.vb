@@ -58,9 +58,9 @@ Public Class frmPurcahseEntry
                 clear()
             End If
 
+            getPayeeInfo()
             ' Clearing the source first makes the lookup rebind when the same table is assigned
             ' again.
-            getPayeeInfo()
             txtpayee.Properties.DataSource = Nothing
             txtpayee.Properties.DataSource = ChqJson.PayeeTable
         Catch ex As Exception
