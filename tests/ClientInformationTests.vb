@@ -99,14 +99,16 @@ Public Class ClientInformationTests
                                Assert.Equal(IO.Path.GetFileName(picked), f.txtfilename.Text)
                                f.btnUpLoad.PerformClick()
                                Assert.Contains(renamed, Shown(f.GridView3, "FileName"))
+                               f.btnListofFiles.PerformClick()
+                               Assert.Equal(Server("SalesRequest=10&id=1").Select(Function(r) CStr(r("FileName"))), Shown(f.GridView3, "FileName"))
                                Dim row = Array.IndexOf(Shown(f.GridView3, "FileName"), renamed)
                                Dim link = CStr(f.GridView3.GetRowCellValue(row, "DownLink"))
                                Assert.Equal("document body", New Net.WebClient().DownloadString(link))
                                LastMessage()
                                ' The download goes to D:\download, no folder here: it fails inside the handler and shows nothing.
-                               f.GridControl3.ClickCell(row, f.GridColumn3)
+                               ClickCell(f.GridControl3, row, f.GridColumn3)
                                Assert.Equal("", LastMessage())
-                               f.GridControl3.ClickCell(row, f.GridColumn4)
+                               ClickCell(f.GridControl3, row, f.GridColumn4)
                                Assert.Equal("File deleted for client 1", LastMessage())
                                Assert.DoesNotContain(renamed, Shown(f.GridView3, "FileName"))
                            End Sub)
@@ -114,18 +116,6 @@ Public Class ClientInformationTests
             IO.File.Delete(picked)
             If renamed <> "" Then IO.File.Delete("/upload/" & renamed)
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub ListOfFilesShowsTheClientsFiles()
-        WithClientForm(Sub(f)
-                           LoadClient(f, 2)
-                           f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
-                           f.btnListofFiles.PerformClick()
-                           Dim files = Shown(f.GridView3, "FileName")
-                           Assert.Equal(Server("SalesRequest=10&id=2").Select(Function(r) CStr(r("FileName"))), files)
-                           Assert.Contains("seed-note.txt", files)
-                       End Sub)
     End Sub
 
     ''' <summary>Opens Client Information from the main window's menu, runs body on it, then closes and disposes it.</summary>
@@ -147,7 +137,7 @@ Public Class ClientInformationTests
 
     ''' <summary>Clicks the client grid's row of that client id.</summary>
     Private Shared Sub LoadClient(ByVal f As frmClientData, ByVal id As Integer)
-        f.GridControl1.ClickCell(Array.IndexOf(Shown(f.GridView1, "ID"), CStr(id)), Nothing)
+        ClickCell(f.GridControl1, Array.IndexOf(Shown(f.GridView1, "ID"), CStr(id)), Nothing)
     End Sub
 
     ''' <summary>The field's values in the rows the grid shows.</summary>

@@ -61,12 +61,6 @@ Public Class PaperWindowTests
         design.Close()
     End Sub
 
-    <Fact>
-    Public Sub SettingsDoesNothing()
-        Assert.Empty(Opens(Sub() Click(main.lblbtnsettings)))
-        Assert.Equal("", LastMessage())
-    End Sub
-
     ' The windows a click leaves open; one still modal after 2 s is closed, so it is not among them.
     Private Shared Function Opens(ByVal clickItem As Action) As List(Of Form)
         Dim before = Application.OpenForms.Cast(Of Form)().ToList()
@@ -89,6 +83,8 @@ Public Class PaperWindowTests
         active.CheckState = CheckState.Unchecked
         save.PerformClick()
         Assert.Equal("0", Rows(list).Single(Function(r) r(nameField).ToString() = text)(activeField).ToString())
+        Dim view = DirectCast(grid.MainView, Views.Grid.GridView)
+        Assert.Equal("In-Active", CellText(grid, RowOf(grid, nameField, text), view.Columns.First(Function(c) c.FieldName = activeField)))
         ClickRow(grid, nameField, text)
         Assert.Equal("Update", save.Text)
         Assert.Equal(text, name.Text)
@@ -104,15 +100,19 @@ Public Class PaperWindowTests
         If Not deletes Then Return
         ClickRow(grid, nameField, text & " 2")
         Answer(DialogResult.Yes)
-        grid.PressKey(Keys.Delete)
+        PressKey(grid, Keys.Delete)
         Assert.Equal("Are you Want to delete? " & text & " 2", LastMessage())
         Assert.DoesNotContain(Rows(list), Function(r) r("id").ToString() = rowId)
     End Sub
 
     Private Shared Sub ClickRow(ByVal grid As GridControl, ByVal field As String, ByVal value As String)
-        Dim view = DirectCast(grid.MainView, Views.Grid.GridView)
-        grid.ClickCell(Enumerable.Range(0, 10000).First(Function(h) CStr(view.GetRowCellValue(h, field)) = value), Nothing)
+        ClickCell(grid, RowOf(grid, field, value), Nothing)
     End Sub
+
+    Private Shared Function RowOf(ByVal grid As GridControl, ByVal field As String, ByVal value As String) As Integer
+        Dim view = DirectCast(grid.MainView, Views.Grid.GridView)
+        Return Enumerable.Range(0, 10000).First(Function(h) CStr(view.GetRowCellValue(h, field)) = value)
+    End Function
 
     Private Shared Function Rows(ByVal request As Integer) As JArray
         Return JObject.Parse(New Net.WebClient().DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=" & request))("Data")

@@ -62,6 +62,41 @@ Module Ui
 
     ''' <summary>Clicks a control that has no PerformClick (a label, a grid), as the mouse would.</summary>
     Public Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' A click of the mouse button on the middle of a grid's cell in that row and column (Nothing: the
+    ''' first shown column): mouse down, click and mouse up on the grid's inner DataGridView, in the
+    ''' order Windows Forms raises them. The grid must be on a shown form.
+    ''' </summary>
+    Public Sub ClickCell(ByVal grid As Control, ByVal rowHandle As Integer, ByVal column As Object, Optional ByVal button As MouseButtons = MouseButtons.Left)
+        Dim inner = DirectCast(grid.Controls(0), DataGridView)
+        Dim index = ColumnIndex(inner, column)
+        If Not inner.Rows(rowHandle).Displayed Then inner.FirstDisplayedScrollingRowIndex = rowHandle
+        Dim r = inner.GetCellDisplayRectangle(index, rowHandle, True)
+        Dim e As New MouseEventArgs(button, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each handler In {"OnMouseDown", "OnClick", "OnMouseClick", "OnMouseUp"}
+            Raise(inner, handler, e)
+        Next
+    End Sub
+
+    ''' <summary>The text a grid shows in the cell of that row and column.</summary>
+    Public Function CellText(ByVal grid As Control, ByVal rowHandle As Integer, ByVal column As Object) As String
+        Dim inner = DirectCast(grid.Controls(0), DataGridView)
+        Return CStr(inner.Rows(rowHandle).Cells(ColumnIndex(inner, column)).FormattedValue)
+    End Function
+
+    Private Function ColumnIndex(ByVal inner As DataGridView, ByVal column As Object) As Integer
+        Return If(column Is Nothing, 0, inner.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is column).Index)
+    End Function
+
+    ''' <summary>A key pressed while the grid's inner DataGridView has the focus.</summary>
+    Public Sub PressKey(ByVal grid As Control, ByVal key As Keys)
+        Raise(grid.Controls(0), "OnKeyDown", New KeyEventArgs(key))
+    End Sub
+
+    Private Sub Raise(ByVal c As Control, ByVal handler As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 End Module

@@ -176,11 +176,10 @@ Namespace DevExpress.XtraBars
 
     ' On EndInit each bar becomes a tool strip (the status bar a status strip) in the dock control of its edge.
     Public Class BarManager
-        Inherits System.ComponentModel.Component
-        Implements System.ComponentModel.ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Public Sub New(container As System.ComponentModel.IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public ReadOnly Property Bars As New List(Of Bar)
@@ -191,10 +190,7 @@ Namespace DevExpress.XtraBars
         Public Property MaxItemId As Integer
         Public Property StatusBar As Bar
 
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        Public Overrides Sub EndInit()
             For Each bar In Bars
                 Dim edge = If(bar.DockStyle = BarDockStyle.Bottom, DockStyle.Bottom, DockStyle.Top)
                 Dim host = DockControls.Find(Function(d) d.Dock = edge)
@@ -214,22 +210,15 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class PopupMenu
-        Inherits System.ComponentModel.Component
-        Implements System.ComponentModel.ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Public Sub New(container As System.ComponentModel.IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public ReadOnly Property LinksPersistInfo As New List(Of LinkPersistInfo)
         Public Property Manager As BarManager
         Public Property Name As String
-
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
     End Class
 End Namespace
 
@@ -296,34 +285,20 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Docking
     Public Class DockManager
-        Inherits System.ComponentModel.Component
-        Implements System.ComponentModel.ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Public Sub New(container As System.ComponentModel.IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public Property Form As ContainerControl
         Public ReadOnly Property TopZIndexControls As New List(Of String)
-
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
     End Class
 End Namespace
 
 Namespace DevExpress.XtraBars.Docking2010.Views
     Public Class BaseView
-        Inherits System.ComponentModel.Component
-        Implements System.ComponentModel.ISupportInitialize
-
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
+        Inherits DevExpress.Utils.DesignerComponent
     End Class
 End Namespace
 
@@ -338,22 +313,15 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Docking2010
     Public Class DocumentManager
-        Inherits System.ComponentModel.Component
-        Implements System.ComponentModel.ISupportInitialize
+        Inherits DevExpress.Utils.DesignerComponent
 
         Public Sub New(container As System.ComponentModel.IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
         Public Property ContainerControl As ContainerControl
         Public Property MenuManager As Object
         Public Property View As Views.BaseView
         Public ReadOnly Property ViewCollection As New List(Of Views.BaseView)
-
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
     End Class
 End Namespace

@@ -77,7 +77,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             If Not _settingValue Then
-                _editValue = Text
+                _editValue = If(Text = "" AndAlso _properties.Mask.MaskType = Mask.MaskType.Numeric, Nothing, Text)
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End If
             MyBase.OnTextChanged(e)

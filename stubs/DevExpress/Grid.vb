@@ -81,21 +81,6 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        ' For tests: a click of the mouse button on the cell of that row and column (Nothing: the
-        ' first shown column), as the user makes it. The grid must be on a shown form.
-        Public Sub ClickCell(rowHandle As Integer, column As Columns.GridColumn, Optional button As MouseButtons = MouseButtons.Left)
-            Dim index = 0
-            For Each c As DataGridViewColumn In _grid.Columns
-                If c.Tag Is column Then index = c.Index
-            Next
-            _grid.ClickCell(rowHandle, index, button)
-        End Sub
-
-        ' For tests: a key pressed while the grid has the focus.
-        Public Sub PressKey(key As Keys)
-            _grid.PressKey(key)
-        End Sub
-
         Private ReadOnly Property View As Views.Grid.GridView
             Get
                 Return TryCast(MainView, Views.Grid.GridView)
@@ -176,6 +161,16 @@ Namespace DevExpress.XtraGrid
             Dim args As New Views.Grid.RowCellStyleEventArgs(e.RowIndex, TryCast(_grid.Columns(e.ColumnIndex).Tag, Columns.GridColumn))
             View.OnRowCellStyle(args)
             If Not args.Appearance.BackColor.IsEmpty Then e.CellStyle.BackColor = args.Appearance.BackColor
+            ' The cell reads as its image combo item's description, or through the column's display format.
+            Dim combo = If(args.Column Is Nothing, Nothing, TryCast(args.Column.ColumnEdit, XtraEditors.Repository.RepositoryItemImageComboBox))
+            Dim item = If(combo Is Nothing, Nothing, combo.Items.FirstOrDefault(Function(i) CStr(i.Value) = Convert.ToString(e.Value)))
+            If item IsNot Nothing Then
+                e.Value = item.Description
+                e.FormattingApplied = True
+            ElseIf args.Column IsNot Nothing AndAlso args.Column.DisplayFormat.FormatType = Utils.FormatType.Numeric AndAlso IsNumeric(e.Value) Then
+                e.Value = CDec(e.Value).ToString(args.Column.DisplayFormat.FormatString)
+                e.FormattingApplied = True
+            End If
         End Sub
 
         Private Sub GridEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
@@ -281,21 +276,6 @@ Namespace DevExpress.XtraGrid
                     Next
                 End If
             End Sub
-
-            Public Sub PressKey(key As Keys)
-                OnKeyDown(New KeyEventArgs(key))
-            End Sub
-
-            ' Mouse down, click and mouse up at the middle of the cell, in the order Windows Forms raises them.
-            Public Sub ClickCell(rowIndex As Integer, columnIndex As Integer, button As MouseButtons)
-                If Not Rows(rowIndex).Displayed Then FirstDisplayedScrollingRowIndex = rowIndex
-                Dim r = GetCellDisplayRectangle(columnIndex, rowIndex, True)
-                Dim e As New MouseEventArgs(button, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
-                OnMouseDown(e)
-                OnClick(e)
-                OnMouseClick(e)
-                OnMouseUp(e)
-            End Sub
         End Class
     End Class
 End Namespace
@@ -375,17 +355,10 @@ End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Base
     Public Class BaseView
-        Inherits System.ComponentModel.Component
-        Implements System.ComponentModel.ISupportInitialize
+        Inherits Utils.DesignerComponent
 
         Public Property Name As String
         Public Property GridControl As GridControl
-
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
     End Class
 End Namespace
 

@@ -9,8 +9,7 @@ Namespace DevExpress.XtraLayout
     End Enum
 
     Public Class BaseLayoutItem
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DesignerComponent
 
         Public Property Name As String
         Public Property Text As String = ""
@@ -20,12 +19,6 @@ Namespace DevExpress.XtraLayout
         Public Property TextSize As Size
         Public Property TextVisible As Boolean = True
         Public Property AllowHotTrack As Boolean
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class LayoutControlItem

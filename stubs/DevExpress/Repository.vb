@@ -115,8 +115,7 @@ End Namespace
 Namespace DevExpress.XtraEditors.Repository
     ' Settings of an editor; the editor that owns them listens to Changed.
     Public Class RepositoryItem
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits DesignerComponent
 
         Public Event EditValueChanged As EventHandler
         Friend Event Changed As EventHandler
@@ -137,7 +136,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Sub RaiseEditValueChanged(sender As Object)
+        Friend Sub RaiseEditValueChanged(sender As Object)
             RaiseEvent EditValueChanged(sender, EventArgs.Empty)
         End Sub
 
@@ -145,10 +144,7 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Overrides Sub EndInit()
             OnChanged()
         End Sub
     End Class

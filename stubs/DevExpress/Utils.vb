@@ -107,18 +107,32 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class ImageCollection
+    ' The base of the designer's components: put in the form's container, with BeginInit and EndInit that do nothing unless overridden.
+    Public Class DesignerComponent
         Inherits Component
         Implements ISupportInitialize
+
+        Public Sub New()
+        End Sub
+
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
+
+        Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class ImageCollection
+        Inherits DesignerComponent
+        Public Sub New(container As IContainer)
+            MyBase.New(container)
+        End Sub
         Public Property ImageStream As ImageCollectionStreamer
         Public ReadOnly Property Images As New ImageCollectionImages
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     ' A small modeless window showing what the program is doing.
@@ -136,7 +150,6 @@ Namespace DevExpress.Utils
             Controls.Add(_label)
             Caption = "Loading..."
             Show()
-            Application.DoEvents()
         End Sub
 
         Public Property Caption As String
