@@ -39,8 +39,7 @@ Public Class PurchaseReportTests
         Dim h = Shown(f).IndexOf(id)
         grid.ClearSelection()
         grid.FirstDisplayedScrollingRowIndex = h
-        Dim c = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Tag Is column).Index
-        Dim r = grid.GetCellDisplayRectangle(c, h, True)
+        Dim r = grid.GetCellDisplayRectangle(ColumnIndex(grid, column), h, True)
         Using b As New Drawing.Bitmap(grid.Width, grid.Height)
             grid.DrawToBitmap(b, New Drawing.Rectangle(Drawing.Point.Empty, b.Size))
             Return b.GetPixel(r.Right - 4, r.Y + r.Height \ 2)

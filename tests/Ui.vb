@@ -87,7 +87,8 @@ Module Ui
         Return CStr(inner.Rows(rowHandle).Cells(ColumnIndex(inner, column)).FormattedValue)
     End Function
 
-    Private Function ColumnIndex(ByVal inner As DataGridView, ByVal column As Object) As Integer
+    ''' <summary>The index in a grid's inner DataGridView of the column shown for that grid column (Nothing: the first).</summary>
+    Public Function ColumnIndex(ByVal inner As DataGridView, ByVal column As Object) As Integer
         Return If(column Is Nothing, 0, inner.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is column).Index)
     End Function
 
