@@ -13,6 +13,7 @@ Public Class clsBillPrint
             tool.ShowPreviewDialog()
             Return True
         Catch ex As Exception
+            ErrorMsg = ex.Message
             Return False
         End Try
     End Function

@@ -40,7 +40,7 @@ Public Class frmAreaMaster
                 crow.active = (chkactive.CheckState)
                 Dim jsonstring As String = JsonConvert.SerializeObject(crow)
 
-                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=2&json=" + jsonstring
+                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=2&json=" + Uri.EscapeDataString(jsonstring)
                 If _JsonSend(massage) = True Then
 
                     loadData()
@@ -54,7 +54,7 @@ Public Class frmAreaMaster
                 crow.areaname = txtareaname.Text
                 crow.active = (chkactive.CheckState)
                 Dim jsonstring As String = JsonConvert.SerializeObject(crow)
-                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=3&json=" + jsonstring
+                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=3&json=" + Uri.EscapeDataString(jsonstring)
                 If _JsonSend(massage) = True Then
 
                     loadData()
@@ -65,6 +65,7 @@ Public Class frmAreaMaster
             End If
         Catch ex As Exception
             box.Caption = ex.Message
+            MessageBox.Show(ex.Message, _title, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             box.Close()
         End Try
@@ -237,7 +238,7 @@ Public Class frmAreaMaster
                 crow.empactive = CStr(CInt(chkempactive.CheckState))
                 Dim jsonstring As String = JsonConvert.SerializeObject(crow)
 
-                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=6&json=" + jsonstring
+                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=6&json=" + Uri.EscapeDataString(jsonstring)
                 If _JsonSend(massage) = True Then
 
                     loadDataEmp()
@@ -254,7 +255,7 @@ Public Class frmAreaMaster
                 crow.empnational = txtnationality.Text
                 crow.empactive = CStr(CInt(chkempactive.CheckState))
                 Dim jsonstring As String = JsonConvert.SerializeObject(crow)
-                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=7&json=" + jsonstring
+                Dim massage As String = M_Details.LinkAjaxRequest + "PaperRequest=7&json=" + Uri.EscapeDataString(jsonstring)
                 If _JsonSend(massage) = True Then
 
                     loadDataEmp()
@@ -265,6 +266,7 @@ Public Class frmAreaMaster
             End If
         Catch ex As Exception
             box.Caption = ex.Message
+            MessageBox.Show(ex.Message, _title, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             box.Close()
         End Try

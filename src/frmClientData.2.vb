@@ -27,12 +27,13 @@ Partial Public Class frmClientData
     Private Sub GridControl1_Click(sender As Object, e As EventArgs) Handles GridControl1.Click
         Try
             Dim strid As String
-            ' Update mode is set before the fetch, so a later Save sends request 8 with whatever
-            ' id is in txtclientid.
-            _modeOfSave = "Update"
-            btnSave.Text = "Update"
             strid = GridView1.GetFocusedRowCellValue("ID").ToString()
-            getClientInfoById(strid)
+            ' Update mode is set only after the client was fetched, so a later Save sends request
+            ' 8 with that client's id.
+            If getClientInfoById(strid) Then
+                _modeOfSave = "Update"
+                btnSave.Text = "Update"
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -130,7 +131,7 @@ Partial Public Class frmClientData
                 clientInfo.dcm_comid = _companyInfo.ComId
                 clientInfo.dcm_locid = _companyInfo.LocId
                 clientInfoJSON = JsonConvert.SerializeObject(clientInfo)
-                RequestAPI = M_Details.LinkAjaxRequest + "AjaxRequest=7&json=" + clientInfoJSON
+                RequestAPI = M_Details.LinkAjaxRequest + "AjaxRequest=7&json=" + Uri.EscapeDataString(clientInfoJSON)
                 If _JsonSend(RequestAPI, errMsg) = True Then
                     ' Reusing the New handler resets the mode and reloads the grid, so the saved
                     ' client shows and the next code advances.
@@ -160,7 +161,7 @@ Partial Public Class frmClientData
                 clientInfo.dcm_comid = _companyInfo.ComId
                 clientInfo.dcm_locid = _companyInfo.LocId
                 clientInfoJSON1 = JsonConvert.SerializeObject(clientInfo)
-                RequestAPI = M_Details.LinkAjaxRequest + "AjaxRequest=8&json=" + clientInfoJSON1
+                RequestAPI = M_Details.LinkAjaxRequest + "AjaxRequest=8&json=" + Uri.EscapeDataString(clientInfoJSON1)
                 If _JsonSend(RequestAPI) = True Then
                     btnNew_Click(e, e)
                     mw.Caption = "Data Updated"
@@ -168,6 +169,7 @@ Partial Public Class frmClientData
             End If
         Catch ex As Exception
             mw.Caption = ex.Message
+            XtraMessageBox.Show(ex.Message, "Msg", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The wait dialog is closed on every path, including after an exception.
             mw.Close()

@@ -93,9 +93,8 @@ Partial Public Class frmClientData
                 ' shows the original name.
                 My.Computer.FileSystem.RenameFile(selectedPath, txtautocode.Text & _fileExten)
                 txtfilename.Text = FileName
-                ' This path points at the renamed file only when the file was picked from the
-                ' upload folder at the root of its drive.
-                btnBrowse.Text = pReutn & "upload\" & txtautocode.Text & _fileExten
+                ' The renamed file stays in the folder it was picked from.
+                btnBrowse.Text = Path.Combine(Path.GetDirectoryName(selectedPath), txtautocode.Text & _fileExten)
             End If
             Return True
         Catch ex As Exception
@@ -173,7 +172,7 @@ Partial Public Class frmClientData
             If GridView3.FocusedColumn.ColumnHandle = 2 Then
 
                     Using client = New WebClient()
-                        client.Credentials = New NetworkCredential("storage.user@mail.example", "YOUR_PASSWORD")
+                        client.Credentials = New NetworkCredential(My.Settings.StorageUser, My.Settings.StoragePassword)
                     client.DownloadFile(DownLink, "D:\download\" & filename)
                     MessageBox.Show("D:\download\" & filename, "Download", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End Using
@@ -194,7 +193,7 @@ Partial Public Class frmClientData
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Download", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -75,7 +75,7 @@ Public Class frmPurcahseEntry
             ' ValueMember is "Id".
             Dim supp As String = txtpayee.Text
             ' If no amount is entered, EditValue may be Nothing. ToString then throws, and the
-            ' outer Catch ends the click without any message.
+            ' outer Catch shows the error.
             Dim amt As String = txtamount.EditValue.ToString
             Dim dt As String = txtinvoicedate.Text
             Dim message As String = String.Format("Supplier: {0}{3}Amount: {1}{3}Date: {2}{3}{3}Do you want to continue?", supp, amt, dt, vbNewLine)
@@ -90,12 +90,13 @@ Public Class frmPurcahseEntry
             If btnsave.Text = "Save" Then
 
                 Dim Invoicedate As String = ""
-                ' CDate parses the displayed text with the current culture. If the text does not
-                ' parse, the exception lands in the empty Catch and nothing is sent or reported.
-                _DateConversionyyyymmdd(CDate(txtinvoicedate.Text), Invoicedate)
+                ' CDate reads the editor's date value, written in the current culture, not its
+                ' day-first text. An empty or unreadable date throws into the Catch, which shows
+                ' it, and nothing is sent.
+                _DateConversionyyyymmdd(CDate(txtinvoicedate.EditValue.ToString), Invoicedate)
 
                 Dim PuchaseDate As String = ""
-                _DateConversionyyyymmdd(CDate(txtpurchasedate.Text), PuchaseDate)
+                _DateConversionyyyymmdd(CDate(txtpurchasedate.EditValue.ToString), PuchaseDate)
 
                 Dim Data As PurchaseEntry = New PurchaseEntry()
                 Data.pim_inv_date = Invoicedate
@@ -122,10 +123,10 @@ Public Class frmPurcahseEntry
 
             If btnsave.Text = "Update" Then
                 Dim Invoicedate As String = ""
-                _DateConversionyyyymmdd(CDate(txtinvoicedate.Text), Invoicedate)
+                _DateConversionyyyymmdd(CDate(txtinvoicedate.EditValue.ToString), Invoicedate)
 
                 Dim PuchaseDate As String = ""
-                _DateConversionyyyymmdd(CDate(txtpurchasedate.Text), PuchaseDate)
+                _DateConversionyyyymmdd(CDate(txtpurchasedate.EditValue.ToString), PuchaseDate)
 
                 Dim Data As PurchaseEntry = New PurchaseEntry()
                 If String.IsNullOrEmpty(txttransno.Text) Then
@@ -157,7 +158,7 @@ Public Class frmPurcahseEntry
             End If
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, "Chq", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Function _Json(ByVal url As String, ByVal method As String, ByVal data As String)

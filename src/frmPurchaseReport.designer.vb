@@ -581,7 +581,7 @@ Partial Class frmPurchaseReport
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
         Me.GridColumn3.OptionsColumn.AllowFocus = False
-        Me.GridColumn3.SortMode = DevExpress.XtraGrid.ColumnSortMode.DisplayText
+        Me.GridColumn3.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
         Me.GridColumn3.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "pim_pur_amt", "", "0.00")})
         Me.GridColumn3.Tag = New Decimal(New Integer() {0, 0, 0, 0})
         Me.GridColumn3.Visible = True
@@ -686,7 +686,7 @@ Partial Class frmPurchaseReport
         Me.GridColumn10.Name = "GridColumn10"
         Me.GridColumn10.OptionsColumn.AllowEdit = False
         Me.GridColumn10.OptionsColumn.AllowFocus = False
-        Me.GridColumn10.SortMode = DevExpress.XtraGrid.ColumnSortMode.DisplayText
+        Me.GridColumn10.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
         Me.GridColumn10.Visible = True
         Me.GridColumn10.VisibleIndex = 0
         Me.GridColumn10.Width = 70

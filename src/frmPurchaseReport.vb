@@ -70,6 +70,7 @@ Public Class frmPurchaseReport
         Catch ex As Exception
             GridControl1.DataSource = Nothing
             wait.Close()
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             wait.Close()
         End Try
@@ -99,6 +100,7 @@ Public Class frmPurchaseReport
         Catch ex As Exception
             GridControl1.DataSource = Nothing
             wait.Close()
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             wait.Close()
         End Try
@@ -170,12 +172,14 @@ Public Class frmPurchaseReport
         Try
             Dim StrPayMode As String = ""
             Dim ivalue As Integer = 0
-            ' The chosen mode is stored only when the dialog returns OK. The selection checks
-            ' below run either way.
+            ' The chosen mode is stored only when the dialog returns OK. A cancel passes nothing
+            ' on.
             frmdothepayment.ShowDialog(ivalue)
             If frmdothepayment.DialogResult = DialogResult.OK Then
                 StrPayMode = frmdothepayment.RadioGroup1.SelectedIndex
                 _PurchaseChequeData.PaymentModeSelection = StrPayMode
+            Else
+                Exit Sub
             End If
 
             Dim rowHandles = GridView1.GetSelectedRows
@@ -264,6 +268,7 @@ Public Class frmPurchaseReport
                 Exit Sub
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -302,16 +307,14 @@ Public Class frmPurchaseReport
         If e.Column.FieldName = "pim_pur_status" Then
             Dim status As String = CStr(View.GetRowCellValue(e.RowHandle, "pim_pur_status"))
             If status = "Pending" Then
-                ' The four-argument FromArgb takes alpha first. These values are (alpha, red,
-                ' green, blue), not RGB plus alpha.
-                e.Appearance.BackColor = Color.FromArgb(34, 193, 195, 1)
-                e.Appearance.BackColor2 = Color.FromArgb(234, 253, 45, 1)
+                e.Appearance.BackColor = Color.FromArgb(34, 193, 195)
+                e.Appearance.BackColor2 = Color.FromArgb(234, 253, 45)
             ElseIf status = "Approved" Then
                 e.Appearance.BackColor = Color.SkyBlue
                 e.Appearance.BackColor2 = Color.SlateBlue
             Else
-                e.Appearance.BackColor = Color.FromArgb(63, 152, 251, 1)
-                e.Appearance.BackColor2 = Color.FromArgb(157, 5, 131, 1)
+                e.Appearance.BackColor = Color.FromArgb(63, 152, 251)
+                e.Appearance.BackColor2 = Color.FromArgb(157, 5, 131)
             End If
         End If
     End Sub
@@ -477,18 +480,18 @@ Public Class frmPurchaseReport
             Dim returnamt As Decimal = 0.0
             Dim balamt As Decimal = 0.0
 
-            ' Sends the focused row's current return and balance values. The Decimal values are
-            ' joined into the query string using the current culture's number format.
+            ' Sends the focused row's current return and balance values, with a point as the
+            ' decimal separator whatever the culture.
             returnamt = CDec(GridView1.GetFocusedRowCellValue("pim_pur_returnamt"))
             balamt = CDec(GridView1.GetFocusedRowCellValue("pim_pur_balamt"))
             Dim trid = GridView1.GetFocusedRowCellValue("pim_id")
 
-            If _JsonSendChq(M_Details.LinkPurRequest + "PurRequest=23&pim_id=" & trid & "&pim_pur_returnamt=" & returnamt & "&pim_pur_balamt=" & balamt) Then
+            If _JsonSendChq(M_Details.LinkPurRequest + "PurRequest=23&pim_id=" & trid & "&pim_pur_returnamt=" & returnamt.ToString(Globalization.CultureInfo.InvariantCulture) & "&pim_pur_balamt=" & balamt.ToString(Globalization.CultureInfo.InvariantCulture)) Then
                 MsgBox("Return Updated : " + CStr(returnamt) + "-" + CStr(balamt) + "-" & trid, vbInformation)
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

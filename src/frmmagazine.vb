@@ -74,7 +74,7 @@ Public Class frmmagazine
                     jsonstring = Newtonsoft.Json.JsonConvert.SerializeObject(paperSave)
                     ' Request 10 creates a title with id 0; request 11 below updates the title
                     ' with the loaded id.
-                    Dim str As String = M_Details.LinkAjaxRequest & "PaperRequest=10&json=" & jsonstring
+                    Dim str As String = M_Details.LinkAjaxRequest & "PaperRequest=10&json=" & Uri.EscapeDataString(jsonstring)
                     If _JsonSend(str) = True Then
                         ' Only a successful send resets the form. On failure the fields and the
                         ' mode stay, so the user can retry.
@@ -93,7 +93,7 @@ Public Class frmmagazine
                     paperSave.cost = txtpapercost.Text
                     paperSave.active = chkactive.CheckState
                     jsonstring = Newtonsoft.Json.JsonConvert.SerializeObject(paperSave)
-                    Dim str As String = M_Details.LinkAjaxRequest & "PaperRequest=11&json=" & jsonstring
+                    Dim str As String = M_Details.LinkAjaxRequest & "PaperRequest=11&json=" & Uri.EscapeDataString(jsonstring)
                     If _JsonSend(str) = True Then
                         btnnew_Click(e, e)
                         w.Caption = "Data Updated"
@@ -101,6 +101,7 @@ Public Class frmmagazine
                 End If
             Catch ex As Exception
                 w.Caption = ex.Message
+                MessageBox.Show(ex.Message, "Magazine", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 w.Close()
             End Try

@@ -14,7 +14,7 @@ Public Class ClientInformationTests
 
     <Fact>
     Public Sub NewClientIsSavedAndTheFormResets()
-        Dim name = "Client " & Guid.NewGuid().ToString("N")
+        Dim name = "Client & Co #" & Guid.NewGuid().ToString("N")
         WithClientForm(Sub(f)
                            Dim code = f.txtclientCode.Text
                            f.txtclientname.Text = name
@@ -42,7 +42,7 @@ Public Class ClientInformationTests
                                f.txtclientfileopendate.Text, f.txtclientaccidentdate.Text, f.txtclientclosedate.Text, f.txtclientcourt.Text, CStr(CInt(f.chkclientactive.CheckState)),
                                f.txtclientotherinfo.Text, f.txtdifence1.Text, f.txtdifence2.Text, CStr(f.txtagent.EditValue)})
                            Assert.Equal("Update", f.btnSave.Text)
-                           stored("dcm_name") = "Edited " & Guid.NewGuid().ToString("N")
+                           stored("dcm_name") = "Edited & Co #" & Guid.NewGuid().ToString("N")
                            f.txtclientname.Text = CStr(stored("dcm_name"))
                            f.btnSave.PerformClick()
                            Assert.Equal(stored.ToString(), Server("AjaxRequest=10&id=2", "ClientInfo")(0).ToString())
@@ -77,8 +77,9 @@ Public Class ClientInformationTests
 
     <Fact>
     Public Sub DocumentIsBrowsedRenamedUploadedAndDeleted()
-        Dim picked = "/upload/" & Guid.NewGuid().ToString("N") & ".txt"
-        IO.Directory.CreateDirectory("/upload")
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim picked = IO.Path.Combine(folder, "picked.txt")
+        IO.Directory.CreateDirectory(folder)
         ' Mono's file dialog falls back to the desktop folder when the code's D:\upload is not there.
         IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         IO.File.WriteAllText(picked, "document body")
@@ -95,7 +96,7 @@ Public Class ClientInformationTests
                                                                               d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
                                                                           End Sub)
                                renamed = f.txtautocode.Text & ".txt"
-                               Assert.True(IO.File.Exists("/upload/" & renamed))
+                               Assert.True(IO.File.Exists(IO.Path.Combine(folder, renamed)))
                                Assert.Equal(IO.Path.GetFileName(picked), f.txtfilename.Text)
                                f.btnUpLoad.PerformClick()
                                Assert.Contains(renamed, Shown(f.GridView3, "FileName"))
@@ -105,16 +106,15 @@ Public Class ClientInformationTests
                                Dim link = CStr(f.GridView3.GetRowCellValue(row, "DownLink"))
                                Assert.Equal("document body", New Net.WebClient().DownloadString(link))
                                LastMessage()
-                               ' The download goes to D:\download, no folder here: it fails inside the handler and shows nothing.
+                               ' The download goes to D:\download, no folder here: it fails and says so.
                                ClickCell(f.GridControl3, row, f.GridColumn3)
-                               Assert.Equal("", LastMessage())
+                               Assert.NotEqual("", LastMessage())
                                ClickCell(f.GridControl3, row, f.GridColumn4)
                                Assert.Equal("File deleted for client 1", LastMessage())
                                Assert.DoesNotContain(renamed, Shown(f.GridView3, "FileName"))
                            End Sub)
         Finally
-            IO.File.Delete(picked)
-            If renamed <> "" Then IO.File.Delete("/upload/" & renamed)
+            IO.Directory.Delete(folder, True)
         End Try
     End Sub
 

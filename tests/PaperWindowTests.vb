@@ -39,6 +39,10 @@ Public Class PaperWindowTests
                 CreateUpdateDelete(f.GridControl2, f.txtareaid, f.txtareaname, f.chkactive, f.btnasave, 1, "areaname", "active", True)
                 f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
                 CreateUpdateDelete(f.GridControlemp, f.txtempid, f.txtempname, f.chkempactive, f.btnesave, 5, "empname", "empactive", True)
+                ClickRow(f.GridControlemp, "empname", "Raju")
+                f.txtempid.Text = "x"
+                f.btnesave.PerformClick()
+                Assert.Contains("""x""", LastMessage())
             End Sub)
     End Sub
 
@@ -71,14 +75,14 @@ Public Class PaperWindowTests
         Return Application.OpenForms.Cast(Of Form)().Except(before).ToList()
     End Function
 
-    ' An empty name sends nothing; a new row is stored inactive; a row click loads it for Update,
+    ' An empty name sends nothing; a new row (its name holding & and #) is stored inactive; a row click loads it for Update,
     ' which stores the new name, active; the Delete key removes it after a Yes.
     Private Shared Sub CreateUpdateDelete(ByVal grid As GridControl, ByVal id As TextEdit, ByVal name As TextEdit, ByVal active As CheckEdit, ByVal save As SimpleButton,
                                           ByVal list As Integer, ByVal nameField As String, ByVal activeField As String, ByVal deletes As Boolean)
         Dim before = Rows(list).Count
         save.PerformClick()
         Assert.Equal(before, Rows(list).Count)
-        Dim text = "Test " & Guid.NewGuid().ToString("N")
+        Dim text = "Test & Co #" & Guid.NewGuid().ToString("N")
         name.Text = text
         active.CheckState = CheckState.Unchecked
         save.PerformClick()

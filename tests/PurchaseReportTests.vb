@@ -84,14 +84,19 @@ Public Class PurchaseReportTests
                     e.txtinvoiceno.Text = invoice
                     e.txtpayee.Text = "Beta Supplies"
                     e.txtamount.Text = "750"
+                    e.txtinvoicedate.Text = "25-11-2026"
                     Ui.Answer(DialogResult.Yes)
+                    ' Saved as on a machine whose dates are month-first.
+                    Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                    Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                     e.btnsave.PerformClick()
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
                     Assert.Equal("Purchase Saved", LastMessage())
                     Assert.Equal("", e.txtinvoiceno.Text)
                 End Sub)
         End Using
         Dim saved = Stored().OfType(Of JObject)().Single(Function(o) CStr(o("pim_pur_invno")) = invoice)
-        Assert.Equal({"201", "750", "Pending", "750"}, {CStr(saved("pim_sup_id")), CDec(saved("pim_pur_amt")).ToString(), CStr(saved("pim_pur_status")), CDec(saved("pim_pur_balamt")).ToString()})
+        Assert.Equal({"201", "750", "Pending", "750", "2026-11-25"}, {CStr(saved("pim_sup_id")), CDec(saved("pim_pur_amt")).ToString(), CStr(saved("pim_pur_status")), CDec(saved("pim_pur_balamt")).ToString(), CStr(saved("pim_inv_date"))})
     End Sub
 
     <Fact>
@@ -112,7 +117,7 @@ Public Class PurchaseReportTests
     End Sub
 
     <Theory>
-    <InlineData(False, "")>
+    <InlineData(False, "Object reference not set to an instance of an object")>
     <InlineData(True, "Update Canceled, Select Trno")>
     Public Sub PurchaseEntryWithoutAmountOrTransNoSendsNothing(ByVal edit As Boolean, ByVal message As String)
         Using f = Report()
@@ -229,7 +234,7 @@ Public Class PurchaseReportTests
         End Using
     End Sub
 
-    Private Shared Sub Pay(ByVal f As frmPurchaseReport, ByVal ids As String)
+    Private Shared Sub Pay(ByVal f As frmPurchaseReport, ByVal ids As String, Optional ByVal cancel As Boolean = False)
         Dim first = True
         For Each id In ids.Split(" "c).Select(AddressOf Integer.Parse)
             If first Then ClickCell(f.GridControl1, Shown(f).IndexOf(id), Nothing) Else f.GridView1.SelectRow(Shown(f).IndexOf(id))
@@ -240,7 +245,7 @@ Public Class PurchaseReportTests
         WhileOpen(Of frmdothepayment)(Sub() f.DoThePaymentToolStripMenuItem.PerformClick(),
             Sub(d)
                 d.RadioGroup1.SelectedIndex = 1
-                d.btnOk.PerformClick()
+                If cancel Then d.btnCancel.PerformClick() Else d.btnOk.PerformClick()
             End Sub)
     End Sub
 
@@ -257,12 +262,13 @@ Public Class PurchaseReportTests
     End Sub
 
     <Theory>
-    <InlineData("200", "Kindly Do The Approval Than Proceed The Payment" & vbCrLf & "Trno : 200")>
-    <InlineData("201 202", "Already Payment Done" & vbCrLf & "Trno : 202")>
-    <InlineData("201 203", "We Can not able to do the payment for mulitple Supplier")>
-    Public Sub DoThePaymentRefuses(ByVal ids As String, ByVal message As String)
+    <InlineData("200", "Kindly Do The Approval Than Proceed The Payment" & vbCrLf & "Trno : 200", False)>
+    <InlineData("201 202", "Already Payment Done" & vbCrLf & "Trno : 202", False)>
+    <InlineData("201 203", "We Can not able to do the payment for mulitple Supplier", False)>
+    <InlineData("201 204", "", True)>
+    Public Sub DoThePaymentRefuses(ByVal ids As String, ByVal message As String, ByVal cancel As Boolean)
         Using f = Report()
-            Pay(f, ids)
+            Pay(f, ids, cancel)
             Assert.StartsWith(message, LastMessage())
             Assert.False(functionModule._PurchaseChequeData.PurchaseChequeMode)
             Assert.True(f.Visible)

@@ -114,6 +114,24 @@ Namespace My
                 Return CType(Me("UserName"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property StorageUser() As String
+            Get
+                Return CType(Me("StorageUser"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property StoragePassword() As String
+            Get
+                Return CType(Me("StoragePassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

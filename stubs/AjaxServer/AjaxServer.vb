@@ -64,8 +64,7 @@ Module AjaxServer
     End Sub
 
     Sub Handle(ByVal ctx As HttpListenerContext)
-        ' The query as received: split on "&", each value unescaped (the program sends its JSON
-        ' unencoded, and Uri escapes it on the way).
+        ' The query as received: split on "&", each value unescaped (the program escapes its JSON).
         Dim raw = ctx.Request.RawUrl
         Dim q As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         If raw.Contains("?") Then
