@@ -21,7 +21,7 @@ Module JsonModule
     ''' </summary>
     Public Function _JsonSend(ByVal url As String, Optional ByRef errMsg As String = "") As Boolean
         Try
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New WebClient
             Dim results = JObject.Parse(webClientData.DownloadString(url))
             errMsg = results("Message").ToString()
@@ -47,7 +47,7 @@ Module JsonModule
     ''' </summary>
     Public Function _JsonTable(ByVal url As String, ByRef table As DataTable) As Boolean
         Try
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New WebClient
             Dim results = JObject.Parse(webClientData.DownloadString(url))
             If results("Success").ToString() <> "True" Then
@@ -79,7 +79,7 @@ Module JsonModule
     ''' </summary>
     Public Function _UploadDcoument(ByVal clientId As String, ByVal fileTitle As String, ByVal fileName As String, ByVal filePath As String) As Boolean
         Try
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New WebClient
             Dim answer = webClientData.UploadData(M_Details.LinkAjaxRequest & "SalesRequest=13&id=" & clientId & "&title=" & Uri.EscapeDataString(fileTitle) & "&filename=" & Uri.EscapeDataString(fileName), File.ReadAllBytes(filePath))
             Dim results = JObject.Parse(System.Text.Encoding.UTF8.GetString(answer))

@@ -256,7 +256,7 @@ Module libdir
             Dim strData = ""
             ' ServicePointManager settings are process-wide, so this affects every later web
             ' request in the application.
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New System.Net.WebClient
             ' The query is appended directly to LinkAjaxRequest, so that value must already end
             ' where a query parameter can start.
@@ -290,7 +290,7 @@ Module libdir
         Try
             _JsonPaper.EmpTable.TableName = "EmpTable"
             Dim strData = ""
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New System.Net.WebClient
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=5")
             Dim results = JObject.Parse(strData)
@@ -313,7 +313,7 @@ Module libdir
         Try
             _JsonPaper.PaperTable.TableName = "PaperTable"
             Dim strData = ""
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New System.Net.WebClient
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=9")
             Dim results = JObject.Parse(strData)
@@ -337,7 +337,7 @@ Module libdir
         Try
             _JsonPaper.ShopTable.TableName = "ShopTable"
             Dim strData = ""
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New System.Net.WebClient
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=13")
             Dim results = JObject.Parse(strData)
@@ -360,7 +360,7 @@ Module libdir
         Try
             _JsonPaper.ShopTableDtl.TableName = "ShopTableDtl"
             Dim strData = ""
-            ServicePointManager.SecurityProtocol = 3072
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim webClientData As New System.Net.WebClient
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=17")
             Dim results = JObject.Parse(strData)
