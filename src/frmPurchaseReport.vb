@@ -55,7 +55,7 @@ Public Class frmPurchaseReport
             Dim success = jd("Success").ToString()
             ' Newtonsoft renders a JSON boolean true as "True". When Success is anything else, the
             ' grid keeps showing the previous data.
-            If success.ToString = "True" Then
+            If success = "True" Then
                 wait.Caption = "Data Received.."
                 ds = jd("Data").ToObject(Of DataTable)
                 If ds.Rows.Count > 0 Then
@@ -86,7 +86,7 @@ Public Class frmPurchaseReport
             Dim jd As JObject = JObject.Parse(reader)
 
             Dim success = jd("Success").ToString()
-            If success.ToString = "True" Then
+            If success = "True" Then
                 ds = jd("Data").ToObject(Of DataTable)
                 If ds.Rows.Count > 0 Then
                     GridControl1.DataSource = ds.DefaultView
@@ -116,12 +116,12 @@ Public Class frmPurchaseReport
 
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim client As New WebClient
-            Dim requestString = M_Details.LinkPurRequest + "PurRequest=19&trid=" + CStr(trid) + "&suppcode=" + CStr(suppcode)
+            Dim requestString = M_Details.LinkPurRequest + "PurRequest=19&trid=" + trid + "&suppcode=" + suppcode
             Dim reader = client.DownloadString(requestString)
             Dim jsonObj As JObject = JObject.Parse(reader)
 
             Dim success = jsonObj("Success").ToString()
-            If success.ToString = "True" Then
+            If success = "True" Then
                 Dim data = CType(jsonObj("Data"), JArray)
                 If data IsNot Nothing Then
                     Dim values = data.ToObject(Of String())

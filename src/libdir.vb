@@ -265,7 +265,7 @@ Module libdir
             ' JToken.ToString of a JSON true gives "True". A missing Success key throws here,
             ' which the Catch turns into a message box and False.
             Dim erpsuccess = results("Success").ToString()
-            If erpsuccess.ToString() = "True" Then
+            If erpsuccess = "True" Then
                 ' This swaps in a new shared table instance. Code still holding the earlier
                 ' reference keeps the old rows.
                 _JsonPaper.AreaTable = results("Data").ToObject(Of DataTable)
@@ -295,7 +295,7 @@ Module libdir
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=5")
             Dim results = JObject.Parse(strData)
             Dim erpsuccess = results("Success").ToString()
-            If erpsuccess.ToString() = "True" Then
+            If erpsuccess = "True" Then
                 _JsonPaper.EmpTable = results("Data").ToObject(Of DataTable)
                 If _JsonPaper.EmpTable.Rows.Count > 0 Then
                     Return True
@@ -318,7 +318,7 @@ Module libdir
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=9")
             Dim results = JObject.Parse(strData)
             Dim erpsuccess = results("Success").ToString()
-            If erpsuccess.ToString() = "True" Then
+            If erpsuccess = "True" Then
                 _JsonPaper.PaperTable = results("Data").ToObject(Of DataTable)
                 If _JsonPaper.PaperTable.Rows.Count > 0 Then
                     Return True
@@ -342,7 +342,7 @@ Module libdir
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=13")
             Dim results = JObject.Parse(strData)
             Dim erpsuccess = results("Success").ToString()
-            If erpsuccess.ToString() = "True" Then
+            If erpsuccess = "True" Then
                 _JsonPaper.ShopTable = results("Data").ToObject(Of DataTable)
                 If _JsonPaper.ShopTable.Rows.Count > 0 Then
                     Return True
@@ -365,7 +365,7 @@ Module libdir
             strData = webClientData.DownloadString(M_Details.LinkAjaxRequest & "PaperRequest=17")
             Dim results = JObject.Parse(strData)
             Dim erpsuccess = results("Success").ToString()
-            If erpsuccess.ToString() = "True" Then
+            If erpsuccess = "True" Then
                 _JsonPaper.ShopTableDtl = results("Data").ToObject(Of DataTable)
                 If _JsonPaper.ShopTableDtl.Rows.Count > 0 Then
                     Return True
