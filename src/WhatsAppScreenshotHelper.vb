@@ -13,12 +13,12 @@ Public Class WhatsAppScreenshotHelper
             End If
 
             ' Capture grid to image and save in temp folder
-            Dim tempFolder As String = Path.Combine(Path.GetTempPath(), $"GridScreenshot_{Now.Ticks}.png")
+            Dim screenshotPath As String = Path.Combine(Path.GetTempPath(), $"GridScreenshot_{Now.Ticks}.png")
             ' A zero width or height makes the Bitmap constructor throw; the Catch below reports
             ' it as a send error.
             Using bmp As New Bitmap(grid.Width, grid.Height)
                 grid.DrawToBitmap(bmp, New Rectangle(0, 0, grid.Width, grid.Height))
-                bmp.Save(tempFolder, System.Drawing.Imaging.ImageFormat.Png)
+                bmp.Save(screenshotPath, System.Drawing.Imaging.ImageFormat.Png)
             End Using
 
             ' Try to open WhatsApp Desktop app
@@ -40,7 +40,7 @@ Public Class WhatsAppScreenshotHelper
             End If
 
             ' Open folder with the image for easy drag-and-drop
-            Process.Start("explorer.exe", $"/select,{tempFolder}")
+            Process.Start("explorer.exe", $"/select,{screenshotPath}")
         Catch ex As Exception
             MessageBox.Show("Error sending WhatsApp screenshot: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

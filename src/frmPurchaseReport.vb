@@ -18,7 +18,7 @@ Public Class frmPurchaseReport
     ''' _DataLoad runs before CreateTable. GridDataTble_Insert only exists after CreateTable, so the
     ''' payment handler depends on Load having finished.
     ''' </summary>
-    Private Sub frmBankStatement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPurchaseReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Barfromdate.EditValue = Date.Now
         BartoDate.EditValue = Date.Now
 
