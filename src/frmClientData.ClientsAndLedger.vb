@@ -342,7 +342,6 @@ Partial Public Class frmClientData
                             json = wc.DownloadString(M_Details.LinkAjaxRequest + "AjaxPayRec=5" + "&fromdate=" + fromDate + "&todate=" + toDate + "&ledgerid=" + txtledgerId.Text)
                             jsonObj = JObject.Parse(json)
 
-                            OpeningBalance = New DataTable
                             OpeningBalance = jsonObj("BankListTable").ToObject(Of DataTable)()
                             If OpeningBalance.Rows.Count > 0 Then
                                 GridControl2.DataSource = OpeningBalance

@@ -79,15 +79,12 @@ Partial Public Class frmClientData
                 ' with 090503. Two picks in the same second give the same name, and the second
                 ' rename then fails.
                 txtautocode.Text = DateTime.Now.ToString("yyyyMMddHHmmss")
-                Dim FilePath As String = String.Empty
-                Dim _FileInfo As New FileInfo(OpFile.FileName)
                 Dim selectedPath As String = OpFile.FileName
                 Dim FileName As String = Path.GetFileName(selectedPath)
 
 
                 btnBrowse.Text = selectedPath
                 _fileExten = Path.GetExtension(selectedPath)
-                Dim pReutn As String = Path.GetPathRoot(selectedPath)
 
                 ' This renames the chosen file on disk, keeping its extension. The text box still
                 ' shows the original name.
@@ -163,7 +160,6 @@ Partial Public Class frmClientData
 
     Private Sub GridView3_RowClick(sender As Object, e As RowClickEventArgs) Handles GridView3.RowClick
         Try
-            Dim wc = New WebClient()
             Dim DownLink As String = CStr(GridView3.GetFocusedRowCellValue("DownLink"))
             Dim filename = Path.GetFileName(DownLink)
             Dim ID As String = CStr(GridView3.GetFocusedRowCellValue("Id"))

@@ -164,8 +164,7 @@ Public Class frmPurcahseEntry
     Function _Json(ByVal url As String, ByVal method As String, ByVal data As String)
         Try
             Dim request As WebRequest = WebRequest.Create(url)
-            Dim requestData As String = data
-            Dim byteArray() As Byte = System.Text.Encoding.UTF8.GetBytes(requestData)
+            Dim byteArray() As Byte = System.Text.Encoding.UTF8.GetBytes(data)
             request.ContentType = "application/json"
             request.Method = method
             ' The length must be the UTF-8 byte count, not the character count. For example, "é"
@@ -181,7 +180,6 @@ Public Class frmPurcahseEntry
             reader.Close()
             dataStream.Close()
             response.Close()
-            Dim Dataset As JToken = json.Item("Data")
             Dim result As JToken = json.Item("Success")
             ' The comparison is case-sensitive. A JSON boolean true prints as "True" and passes,
             ' but the string "true" fails. A reply with no "Success" key throws here and goes to

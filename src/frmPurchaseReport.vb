@@ -363,7 +363,7 @@ Public Class frmPurchaseReport
 
     Private Sub ViewInvoiceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewInvoiceToolStripMenuItem.Click
         Try
-            Dim table As New DataTable
+            Dim table As DataTable
             Dim status As String = GridView1.GetFocusedRowCellValue("pim_pur_status")
             Dim trno As Integer = GridView1.GetFocusedRowCellValue("pim_id")
             Dim suppno As Integer = GridView1.GetFocusedRowCellValue("pim_sup_id")
@@ -458,7 +458,7 @@ Public Class frmPurchaseReport
     ''' </summary>
     Private Sub RepositoryItemTextEditReturnamt_EditValueChanged(sender As Object, e As EventArgs) Handles RepositoryItemTextEditReturnamt.EditValueChanged
         Try
-            Dim te As New TextEdit
+            Dim te As TextEdit
             Dim editableAmt As Double = 0
             Dim InvAmt As Double = 0.0
             Dim BalAmt As Double = 0.0
